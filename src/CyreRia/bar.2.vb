@@ -105,8 +105,8 @@ Partial Public Class bar
 
 
     ''' <summary>
-    ''' Drops leading characters until no backslash is left, which returns the part after the last
-    ''' backslash: "C:\Apps\note.lnk" gives "note.lnk". The first character is always dropped, even
+    ''' Drops leading characters until no backslash or slash is left, which returns the part after
+    ''' the last separator: "C:\Apps\note.lnk" gives "note.lnk". The first character is always dropped, even
     ''' from a path with no backslash.
     ''' </summary>
     Function namain(ByVal path As String) As String
@@ -115,7 +115,7 @@ Partial Public Class bar
 
         Do
             path = Mid(path, 2)
-            xy = InStr(path, "\")
+            xy = InStr(path, "\") + InStr(path, "/")
         Loop While xy > 0
         Return path
 
@@ -217,7 +217,7 @@ Partial Public Class bar
             AddHandler pict.MouseMove, AddressOf tabs_MouseMove
         Else
             AddHandler pict.MouseMove, AddressOf cat_MouseMove
-            AddHandler pict.MouseClick, AddressOf a
+            AddHandler pict.MouseClick, AddressOf cat_MouseClick
         End If
 
         ' The hover handlers are attached only when iconku is 1, so changing iconku takes effect

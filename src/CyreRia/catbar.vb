@@ -23,14 +23,14 @@ Public Class catbar
         Next
     End Sub
     ''' <summary>
-    ''' Returns the last path segment by dropping leading characters until no backslash remains,
+    ''' Returns the last path segment by dropping leading characters until no backslash or slash remains,
     ''' e.g. "C:\a\b.txt" gives "b.txt". The body runs before the test, so a path with no backslash
     ''' still loses its first character; an empty string returns empty.
     ''' </summary>
     Function namain(ByVal path As String) As String
         Do
             path = Mid(path, 2)
-        Loop Until (InStr(path, "\") <= 0)
+        Loop Until (InStr(path, "\") + InStr(path, "/") <= 0)
         namain = path
     End Function
     Sub adder(ByVal path As String)
