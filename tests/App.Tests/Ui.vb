@@ -101,8 +101,9 @@ Public Module Ui
     End Sub
 
     ''' <summary>
-    ''' Answers the next modal dialog (InputBox or MsgBox) that the code under test opens: its text
-    ''' box gets answer and its OK button is pressed. The dialog's text is returned by Shown.
+    ''' Answers the next modal dialog (InputBox, MsgBox, file or folder dialog) that the code under
+    ''' test opens: its text or file name box gets reply (unless Nothing) and its OK or Open button
+    ''' is pressed. The function returned gives the dialog's caption and texts.
     ''' </summary>
     Public Function Answer(reply As String) As Func(Of String)
         Dim seen As String = Nothing
@@ -112,11 +113,11 @@ Public Module Ui
                                For Each f As Form In Application.OpenForms
                                    If known.Contains(f) OrElse Not f.Visible Then Continue For
                                    t.Stop()
-                                   seen = String.Join(" ", AllControls(f).Select(Function(c) c.Text))
+                                   seen = f.Text & " " & String.Join(" ", AllControls(f).Select(Function(c) c.Text))
                                    For Each c In AllControls(f)
-                                       If TypeOf c Is TextBox Then c.Text = reply
+                                       If reply IsNot Nothing AndAlso (TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)) Then c.Text = reply
                                    Next
-                                   Dim ok = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = DialogResult.OK OrElse b.Text.Replace("&", "") = "OK")
+                                   Dim ok = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = DialogResult.OK OrElse {"OK", "Open"}.Contains(b.Text.Replace("&", "")))
                                    If ok IsNot Nothing Then ok.PerformClick() Else f.Close()
                                    Exit For
                                Next
