@@ -354,8 +354,11 @@ Partial Public Class bar
         End If
         If System.IO.File.Exists(App_Path() & "Resource\" & "mode.src") = True Then
             ' File.Decrypt removes file-system encryption from mode.src before the StreamWriter
-            ' replaces its contents.
-            System.IO.File.Decrypt(App_Path() & "Resource\" & "mode.src")
+            ' replaces its contents. A platform without file encryption has none to remove.
+            Try
+                System.IO.File.Decrypt(App_Path() & "Resource\" & "mode.src")
+            Catch ex As PlatformNotSupportedException
+            End Try
         End If
         Dim b As StreamWriter
         b = New StreamWriter(App_Path() & "Resource\" & "mode.src")
