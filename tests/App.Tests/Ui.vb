@@ -11,6 +11,7 @@ Public Module Ui
     Private host As Control
     Private uiThread As Thread
     Private ReadOnly errors As New List(Of Exception)
+    Private ReadOnly answered As New List(Of Form)
 
     ''' <summary>The program's folder as App_Path() gives it.</summary>
     Public ReadOnly Property AppPath As String
@@ -41,7 +42,7 @@ Public Module Ui
     Public Sub Run(body As Action)
         Start()
         Dim failure As Exception = Nothing
-        host.Invoke(New MethodInvoker(Sub()
+        Dim done = host.BeginInvoke(New MethodInvoker(Sub()
                                           Try
                                               body()
                                           Catch ex As Exception
@@ -50,6 +51,7 @@ Public Module Ui
                                           If failure Is Nothing AndAlso errors.Count > 0 Then failure = errors(0)
                                           errors.Clear()
                                       End Sub))
+        If Not done.AsyncWaitHandle.WaitOne(60000) Then Throw New TimeoutException("The UI thread is stuck, e.g. in an unanswered dialog.")
         If failure IsNot Nothing Then Throw New Exception(failure.ToString())
     End Sub
 
@@ -111,8 +113,9 @@ Public Module Ui
         Dim t As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms
-                                   If known.Contains(f) OrElse Not f.Visible Then Continue For
+                                   If known.Contains(f) OrElse answered.Contains(f) OrElse Not f.Visible Then Continue For
                                    t.Stop()
+                                   answered.Add(f)
                                    seen = f.Text & " " & String.Join(" ", AllControls(f).Select(Function(c) c.Text))
                                    For Each c In AllControls(f)
                                        If reply IsNot Nothing AndAlso (TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)) Then c.Text = reply
