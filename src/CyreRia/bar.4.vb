@@ -28,6 +28,7 @@ Partial Public Class bar
             Dim stra As System.IO.StreamReader
             stra = New StreamReader(App_Path() & "Resource\" & "icon.src")
             iconku = stra.ReadToEnd
+            stra.Close()
         Else
             iconku = 1
         End If

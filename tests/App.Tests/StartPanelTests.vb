@@ -68,6 +68,12 @@ Public Class StartPanelTests
                 t.Button11.PerformClick()
                 Assert.False(File.Exists(AppPath & "Themes/close.src"))
                 Assert.Same(b.clos.InitialImage, b.clos.Image)
+                Answer(png)
+                t.Button3.PerformClick()
+                Assert.Equal(7, b.minim.Image.Width)
+                t.Button1.PerformClick()
+                Assert.Empty(Directory.GetFiles(AppPath & "Themes"))
+                Assert.Same(b.minim.InitialImage, b.minim.Image)
                 t.cd.Color = Drawing.Color.Red
                 Answer(Nothing)
                 t.Button38.PerformClick()

@@ -126,6 +126,10 @@ Public Class ToolsTests
                 Assert.True(b.ahide)
                 Assert.Equal(New Drawing.Point(0, 0), b.Location)
                 Assert.Equal(Screen.PrimaryScreen.Bounds.Height, b.Height)
+                ' The reload read every file back, so they can be written again.
+                s.CheckBox2.Checked = False
+                s.Button2.PerformClick()
+                Assert.Equal("0", File.ReadAllText(AppPath & "Resource/icon.src"))
             End Sub)
     End Sub
 

@@ -109,13 +109,14 @@ Public Module Ui
     ''' </summary>
     Public Function Answer(reply As String) As Func(Of String)
         Dim seen As String = Nothing
-        Dim known = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim known = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).ToList()
         Dim t As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms
                                    If known.Contains(f) OrElse answered.Contains(f) OrElse Not f.Visible Then Continue For
                                    t.Stop()
                                    answered.Add(f)
+                                   AddHandler f.VisibleChanged, Sub() If Not f.Visible Then answered.Remove(f)
                                    seen = f.Text & " " & String.Join(" ", AllControls(f).Select(Function(c) c.Text))
                                    For Each c In AllControls(f)
                                        If reply IsNot Nothing AndAlso (TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)) Then c.Text = reply
