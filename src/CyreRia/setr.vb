@@ -48,6 +48,12 @@ Public Class setr
         CheckBox3.Checked = (baca("hider", "0") = 0)
         TextBox1.Text = baca("lock", "")
         TextBox2.Text = baca("pass", "")
+        webload()
+    End Sub
+    ''' <summary>
+    ''' Lists the saved web sites, one file each in Resource\Web.
+    ''' </summary>
+    Sub webload()
         ListBox1.Items.Clear()
         webfiles = My.Computer.FileSystem.GetFiles(App_Path() & "Resource\Web")
         For Each f As String In webfiles
@@ -107,7 +113,7 @@ Public Class setr
         Loop
         tulis("Web\" & n, TextBox3.Text)
         TextBox3.Text = ""
-        setload()
+        webload()
         startbar.webster()
     End Sub
 
@@ -116,7 +122,7 @@ Public Class setr
             Exit Sub
         End If
         File.Delete(webfiles(ListBox1.SelectedIndex))
-        setload()
+        webload()
         startbar.webster()
     End Sub
 End Class
