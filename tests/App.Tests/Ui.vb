@@ -23,19 +23,26 @@ Public Module Ui
     Private Sub Start()
         If uiThread IsNot Nothing Then Return
         Dim ready As New ManualResetEvent(False)
+        Dim failure As Exception = Nothing
         uiThread = New Thread(Sub()
-                                  Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
-                                  AddHandler Application.ThreadException, Sub(s, e) errors.Add(e.Exception)
-                                  host = New Control()
-                                  host.CreateControl()
-                                  Dim h = host.Handle
-                                  ready.Set()
-                                  Application.Run()
+                                  Try
+                                      Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
+                                      AddHandler Application.ThreadException, Sub(s, e) errors.Add(e.Exception)
+                                      host = New Control()
+                                      host.CreateControl()
+                                      Dim h = host.Handle
+                                  Catch ex As Exception
+                                      failure = ex
+                                  Finally
+                                      ready.Set()
+                                  End Try
+                                  If failure Is Nothing Then Application.Run()
                               End Sub)
         uiThread.SetApartmentState(ApartmentState.STA)
         uiThread.IsBackground = True
         uiThread.Start()
-        ready.WaitOne()
+        If Not ready.WaitOne(60000) Then failure = New TimeoutException("The UI thread did not start.")
+        If failure IsNot Nothing Then uiThread = Nothing : Throw New Exception(failure.ToString())
     End Sub
 
     ''' <summary>Runs the body on the UI thread and fails with what it or a timer threw.</summary>
