@@ -40,10 +40,7 @@ Public Class AppsTests
         Run(Sub()
                 Fresh()
                 File.WriteAllText(AppPath & "Apps/touch.src", "/usr/bin/touch")
-                Dim script = AppPath & "Resource/launch.sh"
-                File.WriteAllText(script, "#!/bin/sh" & vbLf & "touch " & target & vbLf)
-                Process.Start("chmod", "+x " & script).WaitForExit()
-                File.WriteAllText(AppPath & "Apps/launch.src", script)
+                File.WriteAllText(AppPath & "Apps/launch.src", LaunchScript(target))
                 Dim b = StartBar()
                 Fire(b, "tabs_MouseClick", Icon(b, "launch"), Click())
                 Pump(3000, Function() File.Exists(target))

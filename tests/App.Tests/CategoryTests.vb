@@ -34,10 +34,7 @@ Public Class CategoryTests
         Run(Sub()
                 Fresh()
                 Directory.CreateDirectory(AppPath & "Tab/Work")
-                Dim script = AppPath & "Resource/launch.sh"
-                File.WriteAllText(script, "#!/bin/sh" & vbLf & "touch " & target & vbLf)
-                Process.Start("chmod", "+x " & script).WaitForExit()
-                Write("Tab/Work/launch.src", script)
+                Write("Tab/Work/launch.src", LaunchScript(target))
                 Dim b = StartBar()
                 Fire(b, "cat_MouseClick", Cat(b, "Work"), Click())
                 Dim c = My.MyProject.Forms.catbar

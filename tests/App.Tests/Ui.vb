@@ -109,6 +109,14 @@ Public Module Ui
         IO.File.WriteAllText(AppPath & file, text)
     End Sub
 
+    ''' <summary>Writes an executable Resource/launch.sh that creates target when it runs.</summary>
+    Public Function LaunchScript(target As String) As String
+        Dim script = AppPath & "Resource/launch.sh"
+        IO.File.WriteAllText(script, "#!/bin/sh" & vbLf & "touch " & target & vbLf)
+        Process.Start("chmod", "+x " & script).WaitForExit()
+        Return script
+    End Function
+
     ''' <summary>
     ''' Answers the next modal dialog (InputBox, MsgBox, file or folder dialog) that the code under
     ''' test opens: its text or file name box gets reply (unless Nothing) and its OK or Open button
