@@ -244,13 +244,13 @@ Partial Public Class bar
     End Sub
     ''' <summary>
     ''' For app icons, fil holds the launch target and filo holds the display name, both at the
-    ''' index in the icon's Tag. Process.Start accepts a file or a folder, so either one is
+    ''' index in the icon's Tag. bukain accepts a file or a folder, so either one is
     ''' launched.
     ''' </summary>
     Private Sub tabs_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then
             If IO.File.Exists(fil.Items(sender.tag)) = True Or IO.Directory.Exists(fil.Items(sender.tag)) = True Then
-                System.Diagnostics.Process.Start(fil.Items(sender.tag))
+                bukain(fil.Items(sender.tag))
             Else
                 MsgBox("Failed to launch because the file is no longer exists or have been moved", MsgBoxStyle.Exclamation, "Error")
                 fil.Items.Remove(sender.tag)

@@ -190,8 +190,8 @@ Partial Public Class bar
     End Sub
     ''' <summary>
     ''' Slides the bar back in. It moves only while the bar is still outside its docked position,
-    ''' and it clamps to that position before stopping. If the bar is already docked, a tick changes
-    ''' nothing and the timer stays enabled.
+    ''' and it clamps to that position before stopping. If the bar is already docked, a tick only
+    ''' stops the timer, so that anib can slide the bar out again.
     ''' </summary>
     Private Sub anis_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles anis.Tick
         anib.Enabled = False
@@ -202,6 +202,8 @@ Partial Public Class bar
                     Me.Top = 0
                     anis.Enabled = False
                 End If
+            Else
+                anis.Enabled = False
             End If
         ElseIf posisi = "bawah" Then
             If Me.Top > (Screen.PrimaryScreen.Bounds.Height - Me.Height) Then
@@ -210,6 +212,8 @@ Partial Public Class bar
                     Me.Top = Screen.PrimaryScreen.Bounds.Height - Me.Height
                     anis.Enabled = False
                 End If
+            Else
+                anis.Enabled = False
             End If
         ElseIf posisi = "kiri" Then
             If Me.Left < 0 Then
@@ -218,6 +222,8 @@ Partial Public Class bar
                     Me.Left = 0
                     anis.Enabled = False
                 End If
+            Else
+                anis.Enabled = False
             End If
         Else
             If Me.Left > (Screen.PrimaryScreen.Bounds.Width - Me.Width) Then
@@ -226,6 +232,8 @@ Partial Public Class bar
                     Me.Left = Screen.PrimaryScreen.Bounds.Width - Me.Width
                     anis.Enabled = False
                 End If
+            Else
+                anis.Enabled = False
             End If
         End If
     End Sub

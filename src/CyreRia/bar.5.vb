@@ -337,9 +337,9 @@ Partial Public Class bar
     End Sub
 
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
-        ' Folders pass this check as well, and Process.Start opens them in the shell.
+        ' Folders pass this check as well, and bukain opens them in the shell.
         If File.Exists(fil.Items(tags)) = True Or Directory.Exists(fil.Items(tags)) = True Then
-            Process.Start(fil.Items(tags))
+            bukain(fil.Items(tags))
         Else
             ' A missing target counts as a dead shortcut. Its record under Apps is deleted and the
             ' page is redrawn.
@@ -363,7 +363,7 @@ Partial Public Class bar
             ' Cuts the name length plus one separator from the end of the path. If namain yields
             ' "app.exe" from "C:\Tools\app.exe", 8 characters go, leaving "C:\Tools".
             posisi = Microsoft.VisualBasic.Left(posisi, Len(posisi) - panjang - 1)
-            Process.Start(posisi)
+            bukain(posisi)
         Else
             MsgBox("Failed to launch because folder location is not found", MsgBoxStyle.Exclamation, "Error")
         End If

@@ -188,7 +188,7 @@ Public Class catbar
                 Dim strDefer As String = CStr(applic.Items(sender.tag))
                 Dim p As Process
 
-                p = Process.Start(strDefer)
+                p = bukain(strDefer)
             Else
 
                 MsgBox("Failed to launch because the file is no longer exists or have been moved", MsgBoxStyle.Exclamation, "Error")
@@ -400,7 +400,7 @@ Public Class catbar
         If (System.IO.File.Exists(applic.Items(tags)) Or System.IO.Directory.Exists(applic.Items(tags))) Then
             Dim strDefer As String = CStr(applic.Items(tags))
             Dim p As Process
-            p = Process.Start(strDefer)
+            p = bukain(strDefer)
             If bar.hider = True Then
                 animab.Enabled = True
             End If
@@ -424,7 +424,7 @@ Public Class catbar
             ' "b.exe" has length 5, so Left keeps 10-5-1 = 4 characters, "C:\a".
             strDefer = Microsoft.VisualBasic.Left(strDefer, Microsoft.VisualBasic.Len(strDefer) - wah - 1)
             Dim p As Process
-            p = Process.Start(strDefer)
+            p = bukain(strDefer)
             If bar.hider = True Then
                 animab.Enabled = True
             End If

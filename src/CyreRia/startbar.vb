@@ -213,14 +213,14 @@ Public Class startbar
                 Do
 
 
-                    Diagnostics.Process.Start(weba.Items.Item(i))
+                    bukain(weba.Items.Item(i))
 
                     i = i + 1
 
 
                 Loop While i < weba.Items.Count
             Else
-                System.Diagnostics.Process.Start("www.toolbar-home.example")
+                bukain("www.toolbar-home.example")
             End If
             If hides = True Then
                 animab.Enabled = True

@@ -34,19 +34,38 @@ Public Class AppsTests
     End Sub
 
     <Fact>
-    Public Sub LeftClickLaunchesTheTarget()
+    Public Sub LeftClickLaunchesAProgramAndHandsADocumentToTheOpener()
         Dim target = Path.GetTempFileName()
         File.Delete(target)
         Run(Sub()
                 Fresh()
-                File.WriteAllText(AppPath & "Apps/touch.src", "/usr/bin/touch")
+                Dim xdg = Opener()
+                Dim doc = AppPath & "Resource/my notes #1.txt"
+                File.WriteAllText(doc, "")
+                File.WriteAllText(AppPath & "Apps/notes.src", doc)
                 File.WriteAllText(AppPath & "Apps/launch.src", LaunchScript(target))
                 Dim b = StartBar()
                 Fire(b, "tabs_MouseClick", Icon(b, "launch"), Click())
                 Pump(3000, Function() File.Exists(target))
+                Fire(b, "tabs_MouseClick", Icon(b, "notes"), Click())
+                Assert.Equal("[" & doc & "]", Opened(xdg))
+                Assert.True(b.Visible)
             End Sub)
         Assert.True(File.Exists(target))
         File.Delete(target)
+    End Sub
+
+    <Fact>
+    Public Sub OpenFolderHandsTheTargetsFolderToTheOpener()
+        Run(Sub()
+                Fresh()
+                Dim xdg = Opener()
+                Write("Apps/true.src", "/bin/true")
+                Dim b = StartBar()
+                Fire(b, "tabs_MouseClick", Icon(b, "true"), Click(MouseButtons.Right))
+                b.OpenFolderToolStripMenuItem.PerformClick()
+                Assert.Equal("[/bin]", Opened(xdg))
+            End Sub)
     End Sub
 
     <Fact>

@@ -38,12 +38,17 @@ Public Class BarTests
         Run(Sub()
                 Fresh()
                 Dim b = StartBar()
-                Cursor.Position = New Drawing.Point(640, 400)
-                Pump(3000, Function() b.Top = -b.Height)
-                Assert.Equal(-b.Height, b.Top)
-                Cursor.Position = New Drawing.Point(640, 0)
-                Pump(3000, Function() b.Top = 0)
-                Assert.Equal(0, b.Top)
+                ' Twice: once it has slid back in and the pointer has rested at the edge, the bar slides
+                ' out again.
+                For round = 1 To 2
+                    Cursor.Position = New Drawing.Point(640, 400)
+                    Pump(3000, Function() b.Top = -b.Height)
+                    Assert.Equal(-b.Height, b.Top)
+                    Cursor.Position = New Drawing.Point(640, 0)
+                    Pump(3000, Function() b.Top = 0)
+                    Assert.Equal(0, b.Top)
+                    Pump(300)
+                Next
                 ' An open start panel keeps the bar in place.
                 b.isclicked = True
                 Cursor.Position = New Drawing.Point(640, 400)

@@ -118,6 +118,26 @@ Public Module Ui
     End Function
 
     ''' <summary>
+    ''' Puts an xdg-open first on PATH that writes its arguments, each in brackets, to the file
+    ''' whose path it returns.
+    ''' </summary>
+    Public Function Opener() As String
+        Dim bin = AppPath & "Resource/bin"
+        Dim opened = AppPath & "Resource/opened.txt"
+        Directory.CreateDirectory(bin)
+        IO.File.WriteAllText(bin & "/xdg-open", "#!/bin/sh" & vbLf & "printf '[%s]' ""$@"" > '" & opened & "'" & vbLf)
+        Process.Start("chmod", "+x " & bin & "/xdg-open").WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Return opened
+    End Function
+
+    ''' <summary>Lets the UI thread's timers tick until xdg-open has written file, and reads it.</summary>
+    Public Function Opened(file As String) As String
+        Pump(3000, Function() IO.File.Exists(file) AndAlso IO.File.ReadAllText(file) <> "")
+        Return If(IO.File.Exists(file), IO.File.ReadAllText(file), "")
+    End Function
+
+    ''' <summary>
     ''' Answers the next modal dialog (InputBox, MsgBox, file or folder dialog) that the code under
     ''' test opens: its text or file name box gets reply (unless Nothing) and its OK or Open button
     ''' is pressed. The function returned gives the dialog's caption and texts.
