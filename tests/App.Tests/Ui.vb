@@ -109,12 +109,17 @@ Public Module Ui
         IO.File.WriteAllText(AppPath & file, text)
     End Sub
 
+    ''' <summary>Writes file as an executable shell script that runs line.</summary>
+    Private Sub Script(file As String, line As String)
+        IO.File.WriteAllText(file, "#!/bin/sh" & vbLf & line & vbLf)
+        Process.Start("chmod", "+x " & file).WaitForExit()
+    End Sub
+
     ''' <summary>Writes an executable Resource/launch.sh that creates target when it runs.</summary>
     Public Function LaunchScript(target As String) As String
-        Dim script = AppPath & "Resource/launch.sh"
-        IO.File.WriteAllText(script, "#!/bin/sh" & vbLf & "touch " & target & vbLf)
-        Process.Start("chmod", "+x " & script).WaitForExit()
-        Return script
+        Dim launch = AppPath & "Resource/launch.sh"
+        Script(launch, "touch " & target)
+        Return launch
     End Function
 
     ''' <summary>
@@ -125,8 +130,7 @@ Public Module Ui
         Dim bin = AppPath & "Resource/bin"
         Dim opened = AppPath & "Resource/opened.txt"
         Directory.CreateDirectory(bin)
-        IO.File.WriteAllText(bin & "/xdg-open", "#!/bin/sh" & vbLf & "printf '[%s]' ""$@"" > '" & opened & "'" & vbLf)
-        Process.Start("chmod", "+x " & bin & "/xdg-open").WaitForExit()
+        Script(bin & "/xdg-open", "printf '[%s]' ""$@"" > '" & opened & "'")
         Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
         Return opened
     End Function
