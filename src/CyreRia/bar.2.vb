@@ -8,12 +8,12 @@ Partial Public Class bar
     End Function
 
     ''' <summary>
-    ''' Disposing a control also removes it from pan.Controls, so the collection shrinks while this
-    ''' loop walks it.
+    ''' Disposing a control also removes it from pan.Controls, so the loop walks the collection
+    ''' from its end.
     ''' </summary>
     Sub clear(ByVal pan As Panel)
-        For Each con As Control In pan.Controls
-            con.Dispose()
+        For i As Integer = pan.Controls.Count - 1 To 0 Step -1
+            pan.Controls(i).Dispose()
         Next
     End Sub
 
@@ -68,6 +68,8 @@ Partial Public Class bar
         sshot.Left = calc.Left + calc.Width + 3
         tools.Left = sshot.Left + sshot.Width + 3
         musics.Left = tools.Left + tools.Width + 3
+        cate.Left = musics.Left + musics.Width + 3
+        ref.Left = cate.Left + cate.Width + 3
         For Each con As Control In acc.Controls
             con.Width = 44
             con.Height = 41
@@ -126,9 +128,9 @@ Partial Public Class bar
         Dim nm As String
         If Not tipe Then
             Try
-                ' Strips a four-character extension such as ".lnk". Left throws when the name is
-                ' shorter than four characters, and the catch then keeps the whole name.
-                nm = Microsoft.VisualBasic.Left(namain(path), Len(namain(path)) - 4)
+                ' Strips the extension, such as ".lnk", as a drop names the record. Left throws when
+                ' the name has no dot, and the catch then keeps the whole name.
+                nm = Microsoft.VisualBasic.Left(namain(path), InStrRev(namain(path), ".") - 1)
             Catch ex As Exception
                 nm = namain(path)
             End Try
@@ -165,9 +167,14 @@ Partial Public Class bar
             End If
         Else
             ' For tabs, the path is an image file. Anything else, including "none", goes to
-            ' ExtractAssociatedIcon, and the catch falls back to the folder picture.
+            ' ExtractAssociatedIcon, and the catch falls back to the folder picture, as it does for
+            ' a file that is no image.
             If File.Exists(path) Then
-                pict.Image = Image.FromFile(path)
+                Try
+                    pict.Image = Image.FromFile(path)
+                Catch ex As Exception
+                    pict.Image = My.Resources.ffold
+                End Try
             Else
                 Try
                     pict.Image = Icon.ExtractAssociatedIcon(path).ToBitmap
@@ -232,7 +239,7 @@ Partial Public Class bar
     Sub explore(ByVal tab As Control)
 
         ' berapa and sama start equal. addpic raises berapa on a wrap, and the mismatch below
-        ' resets the next position to the start of a row or column.
+        ' moves the next position past the wrapped icon at the start of a row or column.
         berapa = 1
         sama = 1
 
@@ -310,7 +317,8 @@ Partial Public Class bar
 
                 If posisi = "atas" Or posisi = "bawah" Then
                     If sama <> berapa Then
-                        samping = 3
+                        ' addpic put the wrapped icon at 3, so the next one goes beside it.
+                        samping = 3 + calc.Width + 5
                         bawah = bawah + Me.Height
                         sama = berapa
                     Else
@@ -452,7 +460,9 @@ Partial Public Class bar
                 Call addpic(path, True, tabs, kiri, atas, i)
                 If posisi = "atas" Or posisi = "bawah" Then
                     If sama <> berapa Then
-                        kiri = 3
+                        ' addpic put the wrapped tab first in the new row or column, so the next
+                        ' one goes after it.
+                        kiri = 3 + calc.Width + 5
                         atas = atas + Me.Height
                         sama = berapa
                     Else
@@ -460,7 +470,7 @@ Partial Public Class bar
                     End If
                 Else
                     If sama <> berapa Then
-                        atas = 3
+                        atas = 3 + 41 + 5
                         kiri = kiri + Me.Width
                         sama = berapa
                     Else

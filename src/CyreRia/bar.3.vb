@@ -128,15 +128,18 @@ Partial Public Class bar
             End If
         End If
 
-        ' fc.src holds an HTML-style colour string for the label. Unlike the images, a bad value
-        ' here is not caught.
+        ' fc.src holds an HTML-style colour string for the label. A bad value is ignored, as in
+        ' themez, and the label keeps its colour.
         If File.Exists(App_Path() & "Resource\fc.src") = True Then
             Dim read As New IO.StreamReader(App_Path() & "Resource\fc.src")
             Dim path As String
             path = read.ReadToEnd
             read.Close()
 
-            namaapp.ForeColor = ColorTranslator.FromHtml(path)
+            Try
+                namaapp.ForeColor = ColorTranslator.FromHtml(path)
+            Catch
+            End Try
         End If
 
     End Sub
@@ -145,8 +148,9 @@ Partial Public Class bar
         namaapp.Text = fold.Items(sender.tag)
     End Sub
     ''' <summary>
-    ''' Left click toggles the category panel for the tab whose Tag indexes fold. A right click
-    ''' opens menu2 at the cursor, and tags records which tab that menu acts on.
+    ''' Left click toggles the category panel for the tab whose Tag indexes fold; catbar.path
+    ''' names the category it shows. A right click opens menu2 at the cursor, and tags records
+    ''' which tab that menu acts on.
     ''' </summary>
     Private Sub cat_MouseClick(ByVal sender As PictureBox, ByVal e As MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then
@@ -197,7 +201,7 @@ Partial Public Class bar
                 catbar.anima.Enabled = True
 
             Else
-                If sender.Tag = catbar.tags Then
+                If fold.Items(sender.Tag) = catbar.path Then
                     catb = False
                     catbar.animab.Enabled = True
 
@@ -297,6 +301,8 @@ Partial Public Class bar
            My.Computer.Screen.Bounds.Height)
         Dim g As System.Drawing.Graphics = Graphics.FromImage(bm)
         g.CopyFromScreen(New Point(0, 0), New Point(0, 0), sz)
+        g.Dispose()
+        If pic.Image IsNot Nothing Then pic.Image.Dispose()
         pic.Image = bm
     End Sub
 

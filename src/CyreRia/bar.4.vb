@@ -130,11 +130,13 @@ Partial Public Class bar
                 b = My.Resources.bar
             End If
         End If
-        ' Themes\bar.src holds the path of an image that replaces the built-in bar picture.
+        ' Themes\bar.src holds the path of an image that replaces the built-in bar picture. The
+        ' image is loaded in the Try below, so a path that fails falls back to the built-in one.
+        Dim barsrc As String = Nothing
         If System.IO.File.Exists(App_Path() & "Themes\" & "bar.src") = True Then
             Dim stras As System.IO.StreamReader
             stras = New StreamReader(App_Path() & "Themes\" & "bar.src")
-            b = Image.FromFile(stras.ReadToEnd)
+            barsrc = stras.ReadToEnd
 
             stras.Close()
         End If
@@ -142,7 +144,7 @@ Partial Public Class bar
         ' of its background image.
         Me.TransparencyKey = Me.BackColor
         Try
-
+            If barsrc IsNot Nothing Then b = Image.FromFile(barsrc)
             Me.BackgroundImage = b
         Catch
 

@@ -87,10 +87,10 @@ Partial Public Class bar
             fil.Items.Add(FileName)
             ' Count - 1 is the index of the path just added, so the picture matches its fil entry.
             addpic(FileName, False, applic, samping, bawah, fil.Items.Count - 1)
-            If InStr(FileName, ".") <> 0 Then
-                ' Drops the last four characters of the namain result, which fits a dot plus a
-                ' three-letter extension such as ".exe".
-                FileName = Microsoft.VisualBasic.Left(namain(FileName), Len(namain(FileName)) - 4)
+            If InStr(namain(FileName), ".") <> 0 Then
+                ' Drops the extension of the namain result: its last dot and what follows, such as
+                ' ".exe".
+                FileName = Microsoft.VisualBasic.Left(namain(FileName), InStrRev(namain(FileName), ".") - 1)
             Else
                 FileName = namain(FileName)
             End If
@@ -498,9 +498,9 @@ Partial Public Class bar
         End If
         Dim tx As String = ofd.FileName
         Dim tg As String = namain(tx)
-        ' Applies the same four-character trim as a dropped file. The full path tx is what goes
-        ' into the record.
-        tg = Microsoft.VisualBasic.Left(tg, Len(tg) - 4)
+        ' Drops the extension as for a dropped file. The full path tx is what goes into the
+        ' record.
+        If InStr(tg, ".") <> 0 Then tg = Microsoft.VisualBasic.Left(tg, InStrRev(tg, ".") - 1)
         tg = tg & ".src"
         tg = App_Path() & "Tab" & "" & "\" & fold.Items(tags) & "\" & tg
         Dim bw As New IO.StreamWriter(tg)

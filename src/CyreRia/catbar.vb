@@ -18,8 +18,8 @@ Public Class catbar
         App_Path = System.AppDomain.CurrentDomain.BaseDirectory()
     End Function
     Sub clear()
-        For Each Control As Control In apps.Controls
-            Control.Dispose()
+        For i As Integer = apps.Controls.Count - 1 To 0 Step -1
+            apps.Controls(i).Dispose()
         Next
     End Sub
     ''' <summary>
@@ -36,9 +36,8 @@ Public Class catbar
     Sub adder(ByVal path As String)
         skr = 0
         brp = 0
-        ' Disposing a control takes it out of apps.Controls while the loop walks that same
-        ' collection, so one pass can leave controls behind. The repeated calls clear what earlier
-        ' passes skipped.
+        ' Disposing a control takes it out of apps.Controls, so clear walks that collection from
+        ' its end and one pass removes every control.
         clear()
         clear()
         clear()
@@ -224,19 +223,20 @@ Public Class catbar
         For Each iFiles As String In strFileNames
             Dim fileNamer As String = (namain(iFiles))
             If InStr(fileNamer, ".") Then
-                fileNamer = Microsoft.VisualBasic.Left(fileNamer, Microsoft.VisualBasic.Len(fileNamer) - 4)
+                fileNamer = Microsoft.VisualBasic.Left(fileNamer, InStrRev(fileNamer, ".") - 1)
             Else
 
             End If
             fileNamer = fileNamer + ".src"
             ' StreamWriter overwrites, so a dropped file whose trimmed name matches an existing
-            ' shortcut replaces that shortcut's target.
-            fileNamer = App_Path() + "Tab\" & bar.fold.Items(Me.tags) & "\" & fileNamer
+            ' shortcut replaces that shortcut's target. path names the open category; tags may
+            ' hold a shortcut's index by now.
+            fileNamer = App_Path() + "Tab\" & path & "\" & fileNamer
             Dim tgh As New System.IO.StreamWriter(fileNamer)
             tgh.Write(iFiles)
             tgh.Close()
             ' The list is rebuilt once per dropped file, not once per drop.
-            adder((App_Path() + "Tab\" & bar.fold.Items(Me.tags)))
+            adder(pathx)
         Next
     End Sub
 
@@ -373,16 +373,16 @@ Public Class catbar
         For Each iFiles As String In strFileNames
             Dim fileNamer As String = (namain(iFiles))
             If InStr(fileNamer, ".") Then
-                fileNamer = Microsoft.VisualBasic.Left(fileNamer, Microsoft.VisualBasic.Len(fileNamer) - 4)
+                fileNamer = Microsoft.VisualBasic.Left(fileNamer, InStrRev(fileNamer, ".") - 1)
             Else
 
             End If
             fileNamer = fileNamer + ".src"
-            fileNamer = App_Path() + "Tab\" & bar.fold.Items(Me.tags) & "\" & fileNamer
+            fileNamer = App_Path() + "Tab\" & path & "\" & fileNamer
             Dim tgh As New System.IO.StreamWriter(fileNamer)
             tgh.Write(iFiles)
             tgh.Close()
-            adder((App_Path() + "Tab\" & bar.fold.Items(Me.tags)))
+            adder(pathx)
         Next
     End Sub
 

@@ -11,6 +11,7 @@ Public Class lockx
             s = read.ReadToEnd
             read.Close()
             Try
+                If back.BackgroundImage IsNot Nothing Then back.BackgroundImage.Dispose()
                 back.BackgroundImage = System.Drawing.Image.FromFile(s)
             Catch
                 back.BackgroundImage = My.Resources.xpeongreen
@@ -80,6 +81,8 @@ Public Class lockx
 
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         If e.KeyChar = Chr(13) Then
+            ' Either way the password box goes down again, so the next click brings it back up.
+            hang = False
             If TextBox1.Text <> pas Then
                 TextBox1.Text = ""
                 animax.Enabled = True

@@ -189,8 +189,10 @@ Public Class themez
     End Sub
 
     Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
-        ' def only resets Image, so the toolbar's BackgroundImage is restored on the next line.
+        ' def only resets Image, so the BackgroundImage that themeloader gave the preview and the
+        ' toolbar's are restored on the next lines.
         def(xtbar, xtbar, "xtbar")
+        xtbar.BackgroundImage = My.Resources.xtremebar1
         bar.xtbar.BackgroundImage = My.Resources.xtremebar1
     End Sub
 
@@ -220,6 +222,7 @@ Public Class themez
             File.Delete(App_Path() & "Themes\sbar.src")
         End If
         sbar.Image = sbar.InitialImage
+        bar.themes()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -291,8 +294,12 @@ Public Class themez
             Dim s As New StreamWriter(App_Path() & "Themes\xtbar.src")
             s.Write(ope.FileName)
             s.Close()
-            xtbar.Image = Image.FromFile(ope.FileName)
-            bar.xtbar.BackgroundImage = Image.FromFile(ope.FileName)
+            Try
+                xtbar.Image = Image.FromFile(ope.FileName)
+                bar.xtbar.BackgroundImage = Image.FromFile(ope.FileName)
+            Catch
+                MsgBox("An error has been occured. Please try again or select different image", MsgBoxStyle.Exclamation, "Error")
+            End Try
         End If
 
     End Sub
@@ -307,9 +314,13 @@ Public Class themez
             Dim s As New StreamWriter(App_Path() & "Themes\bar.src")
             s.Write(ope.FileName)
             s.Close()
-            bars.Image = Image.FromFile(ope.FileName)
-            ' This choice is the background of bar itself, stored as bar.src.
-            bar.BackgroundImage = Image.FromFile(ope.FileName)
+            Try
+                bars.Image = Image.FromFile(ope.FileName)
+                ' This choice is the background of bar itself, stored as bar.src.
+                bar.BackgroundImage = Image.FromFile(ope.FileName)
+            Catch
+                MsgBox("An error has been occured. Please try again or select different image", MsgBoxStyle.Exclamation, "Error")
+            End Try
         End If
 
     End Sub
@@ -328,9 +339,13 @@ Public Class themez
             Dim s As New StreamWriter(App_Path() & "Themes\sbar.src")
             s.Write(ope.FileName)
             s.Close()
-            sbar.Image = Image.FromFile(ope.FileName)
-            ' This choice is the background of startbar, stored as sbar.src.
-            startbar.BackgroundImage = Image.FromFile(ope.FileName)
+            Try
+                sbar.Image = Image.FromFile(ope.FileName)
+                ' This choice is the background of startbar, stored as sbar.src.
+                startbar.BackgroundImage = Image.FromFile(ope.FileName)
+            Catch
+                MsgBox("An error has been occured. Please try again or select different image", MsgBoxStyle.Exclamation, "Error")
+            End Try
         End If
     End Sub
 
@@ -378,9 +393,13 @@ Public Class themez
             Dim s As New StreamWriter(App_Path() & "Themes\mbar.src")
             s.Write(ope.FileName)
             s.Close()
-            musik.Image = Image.FromFile(ope.FileName)
-            ' Saved as mbar.src and shown as the background of musikal.
-            musikal.BackgroundImage = Image.FromFile(ope.FileName)
+            Try
+                musik.Image = Image.FromFile(ope.FileName)
+                ' Saved as mbar.src and shown as the background of musikal.
+                musikal.BackgroundImage = Image.FromFile(ope.FileName)
+            Catch
+                MsgBox("An error has been occured. Please try again or select different image", MsgBoxStyle.Exclamation, "Error")
+            End Try
         End If
     End Sub
 
@@ -389,6 +408,7 @@ Public Class themez
             File.Delete(App_Path() & "Themes\mbar.src")
         End If
         musik.Image = musik.InitialImage
+        bar.themes()
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

@@ -30,6 +30,12 @@ Public Class AppsTests
                 Assert.Equal(2, b.applic.Controls.Count)
                 Fire(b, "tabs_MouseMove", Icon(b, "sh"), Click(MouseButtons.None))
                 Assert.Equal("sh", b.namaapp.Text)
+                ' Only the extension is cut from a name, and a dot in a folder above cuts nothing.
+                Dim notes = AppPath & "Resource/notes.md"
+                File.WriteAllText(notes, "")
+                Fire(b, "applic_DragDrop", b.applic, Drop(notes, AppPath & "Resource/Web"))
+                Assert.Equal(notes, File.ReadAllText(AppPath & "Apps/notes.src"))
+                Assert.Equal(AppPath & "Resource/Web", File.ReadAllText(AppPath & "Apps/Web.src"))
             End Sub)
     End Sub
 
@@ -122,6 +128,7 @@ Public Class AppsTests
                 Next
                 Dim b = StartBar()
                 Assert.True(b.brp > 1)
+                Assert.Equal(60, b.applic.Controls.Cast(Of Control)().Select(Function(p) p.Location).Distinct().Count())
                 Pump(100)
                 Assert.False(b.upf.Enabled)
                 Assert.True(b.downf.Enabled)

@@ -71,6 +71,14 @@ Public Class BarTests
                     Assert.Equal(expected, b.Bounds)
                     Assert.Equal(7, b.clos.Image.Width)
                 Next
+                ' A bar picture that was removed gives a message, and the bar is laid out anew.
+                Write("Themes/bar.src", "/nowhere/bar.png")
+                Write("Apps/true.src", "/bin/true")
+                Dim msg = Answer("")
+                Fire(My.MyProject.Forms.bar, "ref_Click", My.MyProject.Forms.bar.ref, EventArgs.Empty)
+                Pump(3000, Function() My.MyProject.Forms.bar.applic.Controls.Count = 1)
+                Assert.Contains("Error", msg())
+                Assert.Equal(1, My.MyProject.Forms.bar.applic.Controls.Count)
             End Sub)
     End Sub
 

@@ -34,6 +34,7 @@ Public Class CategoryTests
         Run(Sub()
                 Fresh()
                 Directory.CreateDirectory(AppPath & "Tab/Work")
+                Directory.CreateDirectory(AppPath & "Tab/Other")
                 Write("Tab/Work/launch.src", LaunchScript(target))
                 Dim b = StartBar()
                 Fire(b, "cat_MouseClick", Cat(b, "Work"), Click())
@@ -45,14 +46,22 @@ Public Class CategoryTests
                 Fire(c, "catbar_DragDrop", c, New DragEventArgs(New DataObject(DataFormats.FileDrop, {"/bin/true"}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
                 Assert.Equal("/bin/true", File.ReadAllText(AppPath & "Tab/Work/true.src"))
                 Assert.Equal(2, c.apps.Controls.OfType(Of PictureBox)().Count())
+                ' A shortcut's menu, opened and left, changes neither where drops go nor what
+                ' the category's icon does.
+                Fire(c, "pic_MouseClick", c.apps.Controls.OfType(Of PictureBox)().First(Function(p) p.Tag <> c.tags), Click(MouseButtons.Right))
+                c.filemenu.Close()
+                Dim notes = AppPath & "Resource/notes.md"
+                File.WriteAllText(notes, "")
+                Fire(c, "catbar_DragDrop", c, New DragEventArgs(New DataObject(DataFormats.FileDrop, {notes}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                Assert.Equal(notes, File.ReadAllText(AppPath & "Tab/Work/notes.src"))
+                Fire(b, "cat_MouseClick", Cat(b, "Work"), Click())
+                Assert.False(b.catb)
+                Pump(3000, Function() Not c.animab.Enabled)
+                Assert.Equal(-c.Height, c.Top)
                 Dim launch = c.apps.Controls.OfType(Of PictureBox)().First(Function(p) c.applico.Items(p.Tag) = "launch")
                 Fire(c, "pic_MouseClick", launch, Click())
                 Pump(3000, Function() File.Exists(target))
                 Assert.True(File.Exists(target))
-                Fire(b, "cat_MouseClick", Cat(b, "Work"), Click())
-                Pump(3000, Function() Not c.animab.Enabled)
-                Assert.False(b.catb)
-                Assert.Equal(-c.Height, c.Top)
             End Sub)
         File.Delete(target)
     End Sub
@@ -97,6 +106,9 @@ Public Class CategoryTests
                 Answer(png)
                 b.AddFileToolStripMenuItem.PerformClick()
                 Assert.Equal(png, File.ReadAllText(AppPath & "Tab/Work/pic.src"))
+                Answer("/bin/sh")
+                b.AddFileToolStripMenuItem.PerformClick()
+                Assert.Equal("/bin/sh", File.ReadAllText(AppPath & "Tab/Work/sh.src"))
                 b.fbd.SelectedPath = "/usr/bin"
                 Answer(Nothing)
                 b.AddFolderToolStripMenuItem.PerformClick()
@@ -119,7 +131,7 @@ Public Class CategoryTests
         Run(Sub()
                 Fresh()
                 Directory.CreateDirectory(AppPath & "Tab/Work")
-                For i = 1 To 14
+                For i = 1 To 16
                     Write("Tab/Work/app" & i & ".src", "/bin/true")
                 Next
                 Dim b = StartBar()
@@ -137,6 +149,9 @@ Public Class CategoryTests
                 Fire(c, "upf_Click_1", c.upf, EventArgs.Empty)
                 Pump(2000, Function() Not c.Timer2.Enabled)
                 Assert.Equal(top, c.apps.Top)
+                ' A rebuild leaves no icon of the old list behind.
+                Fire(c, "catbar_DragDrop", c, New DragEventArgs(New DataObject(DataFormats.FileDrop, {"/bin/sh"}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                Assert.Equal(2 * 17, c.apps.Controls.Count)
             End Sub)
     End Sub
 
@@ -149,6 +164,7 @@ Public Class CategoryTests
                 Next
                 Dim b = StartBar()
                 Assert.True(b.berapa > 1)
+                Assert.Equal(40, b.tabs.Controls.Cast(Of Control)().Select(Function(p) p.Location).Distinct().Count())
                 Dim top = b.tabs.Top
                 Fire(b, "fdown_Click", b.fdown, EventArgs.Empty)
                 Pump(2000, Function() Not b.fol1.Enabled)

@@ -71,6 +71,13 @@ Public Class StartPanelTests
                 Answer(png)
                 t.Button3.PerformClick()
                 Assert.Equal(7, b.minim.Image.Width)
+                ' A picture that cannot be read gives a message, as Browse does elsewhere.
+                Dim bad = AppPath & "Resource/bad.png"
+                File.WriteAllText(bad, "not a picture")
+                Answer(bad)
+                Dim msg = Answer("")
+                t.Button28.PerformClick()
+                Assert.Contains("Error", msg())
                 t.Button1.PerformClick()
                 Assert.Empty(Directory.GetFiles(AppPath & "Themes"))
                 Assert.Same(b.minim.InitialImage, b.minim.Image)
