@@ -2,7 +2,7 @@ Imports CyreRia
 
 ''' <summary>Jobs 3 to 6: the apps area.</summary>
 Public Class AppsTests
-    Private Shared Function Drop(ParamArray files() As String) As DragEventArgs
+    Friend Shared Function Drop(ParamArray files() As String) As DragEventArgs
         Return New DragEventArgs(New DataObject(DataFormats.FileDrop, files), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
     End Function
 

@@ -43,7 +43,7 @@ Public Class CategoryTests
                 Pump(3000, Function() Not c.anima.Enabled)
                 Assert.Equal(b.Height, c.Top)
                 Assert.Equal({"launch"}, c.applico.Items.Cast(Of String)().ToArray())
-                Fire(c, "catbar_DragDrop", c, New DragEventArgs(New DataObject(DataFormats.FileDrop, {"/bin/true"}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                Fire(c, "catbar_DragDrop", c, AppsTests.Drop("/bin/true"))
                 Assert.Equal("/bin/true", File.ReadAllText(AppPath & "Tab/Work/true.src"))
                 Assert.Equal(2, c.apps.Controls.OfType(Of PictureBox)().Count())
                 ' A shortcut's menu, opened and left, changes neither where drops go nor what
@@ -52,7 +52,7 @@ Public Class CategoryTests
                 c.filemenu.Close()
                 Dim notes = AppPath & "Resource/notes.md"
                 File.WriteAllText(notes, "")
-                Fire(c, "catbar_DragDrop", c, New DragEventArgs(New DataObject(DataFormats.FileDrop, {notes}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                Fire(c, "catbar_DragDrop", c, AppsTests.Drop(notes))
                 Assert.Equal(notes, File.ReadAllText(AppPath & "Tab/Work/notes.src"))
                 Fire(b, "cat_MouseClick", Cat(b, "Work"), Click())
                 Assert.False(b.catb)
@@ -150,7 +150,7 @@ Public Class CategoryTests
                 Pump(2000, Function() Not c.Timer2.Enabled)
                 Assert.Equal(top, c.apps.Top)
                 ' A rebuild leaves no icon of the old list behind.
-                Fire(c, "catbar_DragDrop", c, New DragEventArgs(New DataObject(DataFormats.FileDrop, {"/bin/sh"}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                Fire(c, "catbar_DragDrop", c, AppsTests.Drop("/bin/sh"))
                 Assert.Equal(2 * 17, c.apps.Controls.Count)
             End Sub)
     End Sub
