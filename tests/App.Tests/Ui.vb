@@ -12,6 +12,7 @@ Public Module Ui
     Private uiThread As Thread
     Private ReadOnly errors As New List(Of Exception)
     Private ReadOnly answered As New List(Of Form)
+    Private ReadOnly waiting As New List(Of Windows.Forms.Timer)
 
     ''' <summary>The program's folder as App_Path() gives it.</summary>
     Public ReadOnly Property AppPath As String
@@ -74,6 +75,10 @@ Public Module Ui
 
     ''' <summary>Disposes every default form and lays out empty data folders.</summary>
     Public Sub Fresh()
+        For Each w In waiting
+            w.Stop()
+        Next
+        waiting.Clear()
         Dim forms = My.MyProject.Forms
         For Each p In forms.GetType().GetProperties()
             If p.CanWrite Then p.SetValue(forms, Nothing)
@@ -144,16 +149,20 @@ Public Module Ui
     ''' <summary>
     ''' Answers the next modal dialog (InputBox, MsgBox, file or folder dialog) that the code under
     ''' test opens: its text or file name box gets reply (unless Nothing) and its OK or Open button
-    ''' is pressed. The function returned gives the dialog's caption and texts.
+    ''' is pressed. Answers wait their turn: each takes the dialog that follows the one before it.
+    ''' The function returned gives the dialog's caption and texts.
     ''' </summary>
     Public Function Answer(reply As String) As Func(Of String)
         Dim seen As String = Nothing
         Dim known = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).ToList()
         Dim t As New Windows.Forms.Timer With {.Interval = 50}
+        waiting.Add(t)
         AddHandler t.Tick, Sub()
+                               If waiting(0) IsNot t Then Return
                                For Each f As Form In Application.OpenForms
                                    If known.Contains(f) OrElse answered.Contains(f) OrElse Not f.Visible Then Continue For
                                    t.Stop()
+                                   waiting.Remove(t)
                                    answered.Add(f)
                                    AddHandler f.VisibleChanged, Sub() If Not f.Visible Then answered.Remove(f)
                                    seen = f.Text & " " & String.Join(" ", AllControls(f).Select(Function(c) c.Text))
