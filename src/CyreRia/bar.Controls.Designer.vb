@@ -17,7 +17,7 @@ Partial Class bar
     Friend WithEvents sshot As System.Windows.Forms.PictureBox
     Friend WithEvents musics As System.Windows.Forms.PictureBox
     Friend WithEvents tools As System.Windows.Forms.PictureBox
-    Friend WithEvents calc As System.Windows.Forms.PictureBox
+    Friend WithEvents home As System.Windows.Forms.PictureBox
     Friend WithEvents note As System.Windows.Forms.PictureBox
     Friend WithEvents jam As System.Windows.Forms.Timer
     Friend WithEvents downf As System.Windows.Forms.PictureBox

@@ -58,7 +58,7 @@ Partial Class bar
         Me.sshot = New System.Windows.Forms.PictureBox()
         Me.musics = New System.Windows.Forms.PictureBox()
         Me.tools = New System.Windows.Forms.PictureBox()
-        Me.calc = New System.Windows.Forms.PictureBox()
+        Me.home = New System.Windows.Forms.PictureBox()
         Me.note = New System.Windows.Forms.PictureBox()
         Me.filemenu.SuspendLayout()
         Me.menu2.SuspendLayout()
@@ -76,7 +76,7 @@ Partial Class bar
         CType(Me.sshot, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.musics, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tools, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.calc, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.home, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.note, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -416,7 +416,7 @@ Partial Class bar
         Me.acc.Controls.Add(Me.sshot)
         Me.acc.Controls.Add(Me.musics)
         Me.acc.Controls.Add(Me.tools)
-        Me.acc.Controls.Add(Me.calc)
+        Me.acc.Controls.Add(Me.home)
         Me.acc.Controls.Add(Me.note)
         Me.acc.Location = New System.Drawing.Point(97, 2)
         Me.acc.Name = "acc"
@@ -488,18 +488,18 @@ Partial Class bar
         Me.tools.TabIndex = 14
         Me.tools.TabStop = False
         '
-        'calc
+        'home
         '
-        Me.calc.BackColor = System.Drawing.Color.Transparent
-        Me.calc.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.calc.Image = My.Resources.Resources.startlogo
-        Me.calc.InitialImage = My.Resources.Resources.startlogo
-        Me.calc.Location = New System.Drawing.Point(12, 1)
-        Me.calc.Name = "calc"
-        Me.calc.Size = New System.Drawing.Size(31, 30)
-        Me.calc.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.calc.TabIndex = 13
-        Me.calc.TabStop = False
+        Me.home.BackColor = System.Drawing.Color.Transparent
+        Me.home.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.home.Image = My.Resources.Resources.startlogo
+        Me.home.InitialImage = My.Resources.Resources.startlogo
+        Me.home.Location = New System.Drawing.Point(12, 1)
+        Me.home.Name = "home"
+        Me.home.Size = New System.Drawing.Size(31, 30)
+        Me.home.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.home.TabIndex = 13
+        Me.home.TabStop = False
         '
         'note
         '
@@ -557,7 +557,7 @@ Partial Class bar
         CType(Me.sshot, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.musics, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tools, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.calc, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.home, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.note, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 

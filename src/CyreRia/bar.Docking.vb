@@ -158,7 +158,7 @@ Partial Public Class bar
     ''' completely off screen, then stops itself. Disabling anis first keeps the two slide timers
     ''' from moving the bar in opposite directions.
     ''' </summary>
-    Private Sub anis_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles anib.Tick
+    Private Sub anib_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles anib.Tick
         anis.Enabled = False
         If posisi = "atas" Then
             Me.Top = Me.Top - kecepatan
@@ -195,7 +195,7 @@ Partial Public Class bar
     ''' and it clamps to that position before stopping. If the bar is already docked, a tick only
     ''' stops the timer, so that anib can slide the bar out again.
     ''' </summary>
-    Private Sub anis_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles anis.Tick
+    Private Sub anis_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles anis.Tick
         anib.Enabled = False
         If posisi = "atas" Then
             If Me.Top < 0 Then
@@ -479,7 +479,7 @@ Partial Public Class bar
         startbar.Top = -900
     End Sub
 
-    Private Sub calc_MouseCaptureChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles calc.MouseCaptureChanged
+    Private Sub home_MouseCaptureChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles home.MouseCaptureChanged
 
     End Sub
     ''' <summary>
@@ -561,7 +561,7 @@ Partial Public Class bar
     ''' <summary>
     ''' A left click toggles the start panel; any other button creates a new category.
     ''' </summary>
-    Private Sub calc_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles calc.MouseClick
+    Private Sub home_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles home.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Left Then
             If isclicked = False Then
                 Me.BringToFront()
@@ -602,7 +602,7 @@ Partial Public Class bar
 
     End Sub
 
-    Private Sub calc_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles calc.MouseMove
+    Private Sub home_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles home.MouseMove
         namaapp.Visible = True
         namaapp.Text = "Home Bar"
     End Sub

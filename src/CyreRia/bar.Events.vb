@@ -224,7 +224,7 @@ Partial Public Class bar
         If e.Button = Windows.Forms.MouseButtons.Left Then
         End If
     End Sub
-    Private Sub calc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles calc.Click
+    Private Sub home_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles home.Click
 
     End Sub
     Private Sub applic_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles applic.Paint
@@ -232,7 +232,7 @@ Partial Public Class bar
     End Sub
 
     'FileBar
-    Private Sub tabs_MouseMove1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tabs.MouseMove
+    Private Sub tabs_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tabs.MouseMove
         namaapp.Visible = True
         namaapp.Text = "Category Area : Manage Your Shortcut"
     End Sub
@@ -624,7 +624,7 @@ Partial Public Class bar
 
     End Sub
 
-    Private Sub calc_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles calc.MouseDoubleClick
+    Private Sub home_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles home.MouseDoubleClick
 
     End Sub
 

@@ -58,14 +58,14 @@ Partial Public Class bar
     End Sub
 
     ''' <summary>
-    ''' Puts the accessory row back at normal size. Only the icons are resized; calc keeps its
+    ''' Puts the accessory row back at normal size. Only the icons are resized; home keeps its
     ''' position, and note starts at 3.
     ''' </summary>
     Public Sub posawal()
 
         note.Left = 3
-        calc.Left = note.Left + note.Width + 3
-        sshot.Left = calc.Left + calc.Width + 3
+        home.Left = note.Left + note.Width + 3
+        sshot.Left = home.Left + home.Width + 3
         tools.Left = sshot.Left + sshot.Width + 3
         musics.Left = tools.Left + tools.Width + 3
         cate.Left = musics.Left + musics.Width + 3
@@ -191,7 +191,7 @@ Partial Public Class bar
         ' a wrap happened.
         If posisi = "atas" Or posisi = "bawah" Then
             pict.Left = kiri
-            If pict.Left > tempat.Width - calc.Width Then
+            If pict.Left > tempat.Width - home.Width Then
                 pict.Left = 3
                 pict.Top = tempat.Height + 3
                 tempat.Height = tempat.Height + Me.Height
@@ -202,7 +202,7 @@ Partial Public Class bar
         Else
             ' The same wrap rule for a left or right dock, working in columns and panel width.
             pict.Top = atas
-            If pict.Top > tempat.Height - calc.Height Then
+            If pict.Top > tempat.Height - home.Height Then
                 pict.Top = 3
                 pict.Left = kiri + Me.Width
                 tempat.Width = tempat.Width + Me.Width
@@ -216,12 +216,12 @@ Partial Public Class bar
         ' lists are filled in the same order as the icons.
         pict.Tag = urutan
 
-        pict.Width = calc.Width
-        pict.Height = calc.Height
+        pict.Width = home.Width
+        pict.Height = home.Height
         pict.BackColor = Color.Transparent
         If Not tipe Then
-            AddHandler pict.MouseClick, AddressOf tabs_MouseClick
-            AddHandler pict.MouseMove, AddressOf tabs_MouseMove
+            AddHandler pict.MouseClick, AddressOf app_MouseClick
+            AddHandler pict.MouseMove, AddressOf app_MouseMove
         Else
             AddHandler pict.MouseMove, AddressOf cat_MouseMove
             AddHandler pict.MouseClick, AddressOf cat_MouseClick
@@ -318,20 +318,20 @@ Partial Public Class bar
                 If posisi = "atas" Or posisi = "bawah" Then
                     If sama <> berapa Then
                         ' addpic put the wrapped icon at 3, so the next one goes beside it.
-                        samping = 3 + calc.Width + 5
+                        samping = 3 + home.Width + 5
                         bawah = bawah + Me.Height
                         sama = berapa
                     Else
-                        samping = samping + calc.Width + 5
+                        samping = samping + home.Width + 5
                     End If
                 Else
                     If sama <> berapa Then
                         bawah = 3
                         samping = samping + Me.Width
                         sama = berapa
-                        bawah = bawah + calc.Width
+                        bawah = bawah + home.Width
                     Else
-                        bawah = bawah + calc.Height + 5
+                        bawah = bawah + home.Height + 5
                     End If
                 End If
                 i += 1
@@ -462,11 +462,11 @@ Partial Public Class bar
                     If sama <> berapa Then
                         ' addpic put the wrapped tab first in the new row or column, so the next
                         ' one goes after it.
-                        kiri = 3 + calc.Width + 5
+                        kiri = 3 + home.Width + 5
                         atas = atas + Me.Height
                         sama = berapa
                     Else
-                        kiri = kiri + calc.Width + 5
+                        kiri = kiri + home.Width + 5
                     End If
                 Else
                     If sama <> berapa Then
@@ -526,8 +526,8 @@ Partial Public Class bar
         If posisi = "atas" Or posisi = "bawah" Then
             acc.Top = 0
             acc.Left = restor.Left + restor.Width + 10
-            calc.Left = 3
-            note.Left = calc.Left + calc.Width + 3
+            home.Left = 3
+            note.Left = home.Left + home.Width + 3
             sshot.Left = note.Left + note.Width + 3
             tools.Left = sshot.Left + sshot.Width + 3
             musics.Left = tools.Left + tools.Width + 3
@@ -536,16 +536,16 @@ Partial Public Class bar
             acc.Width = ref.Left + ref.Width + 3
         Else
             acc.Top = restor.Top + restor.Height + 3
-            calc.Top = 3
-            note.Top = calc.Top + calc.Height + 3
+            home.Top = 3
+            note.Top = home.Top + home.Height + 3
             sshot.Top = note.Top + note.Height + 3
             tools.Top = sshot.Top + sshot.Height + 3
             musics.Top = tools.Top + tools.Height + 3
-            calc.Left = 2
-            note.Left = calc.Left
-            sshot.Left = calc.Left
-            tools.Left = calc.Left
-            musics.Left = calc.Left
+            home.Left = 2
+            note.Left = home.Left
+            sshot.Left = home.Left
+            tools.Left = home.Left
+            musics.Left = home.Left
             acc.Height = musics.Top + musics.Height + 3
             acc.Left = 0
             applic.Left = 0

@@ -251,7 +251,7 @@ Partial Public Class bar
     ''' index in the icon's Tag. bukain accepts a file or a folder, so either one is
     ''' launched.
     ''' </summary>
-    Private Sub tabs_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub app_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then
             If IO.File.Exists(fil.Items(sender.tag)) = True Or IO.Directory.Exists(fil.Items(sender.tag)) = True Then
                 bukain(fil.Items(sender.tag))
@@ -306,7 +306,7 @@ Partial Public Class bar
         pic.Image = bm
     End Sub
 
-    Private Sub tabs_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub app_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs)
         namaapp.Visible = True
 
         namaapp.Text = filo.Items(sender.tag)
@@ -356,20 +356,20 @@ Partial Public Class bar
         sender.height = 30
 
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub bar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         starter()
 
         ' The hover animation is wired up only when iconku is 1. With any other value the icons
         ' never resize.
         If iconku = 1 Then
-            AddHandler calc.MouseEnter, AddressOf iconic_MouseEnter
+            AddHandler home.MouseEnter, AddressOf iconic_MouseEnter
             AddHandler note.MouseEnter, AddressOf iconic_MouseEnter
             AddHandler tools.MouseEnter, AddressOf iconic_MouseEnter
             AddHandler cate.MouseEnter, AddressOf iconic_MouseEnter
             AddHandler ref.MouseEnter, AddressOf iconic_MouseEnter
             AddHandler musics.MouseEnter, AddressOf iconic_MouseEnter
             AddHandler sshot.MouseEnter, AddressOf iconic_MouseEnter
-            AddHandler calc.MouseLeave, AddressOf iconic_MouseLeave
+            AddHandler home.MouseLeave, AddressOf iconic_MouseLeave
             AddHandler note.MouseLeave, AddressOf iconic_MouseLeave
             AddHandler tools.MouseLeave, AddressOf iconic_MouseLeave
             AddHandler cate.MouseLeave, AddressOf iconic_MouseLeave

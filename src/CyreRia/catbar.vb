@@ -81,14 +81,14 @@ Public Class catbar
                     sd = New Label()
                     apps.Controls.Add(kk)
                     apps.Controls.Add(sd)
-                    kk.Width = bar.calc.Width
-                    kk.Height = bar.calc.Height
+                    kk.Width = bar.home.Width
+                    kk.Height = bar.home.Height
                     kk.SizeMode = PictureBoxSizeMode.StretchImage
                     kk.Left = kiri
                     kk.Top = atas
                     kk.Cursor = Cursors.Hand
 
-                    atas += bar.calc.Height + 3
+                    atas += bar.home.Height + 3
                     apps.Height += 50
                     a += 50
                     ' brp counts how many extra pages the scroll buttons may step through. On a
@@ -101,9 +101,9 @@ Public Class catbar
                     ' The form grows one icon height per item until it passes the screen height
                     ' minus 500, then stays at that limit plus one icon height.
                     If Me.Height <= Screen.PrimaryScreen.Bounds.Height - 500 Then
-                        Me.Height += bar.calc.Height
+                        Me.Height += bar.home.Height
                     Else
-                        Me.Height = Screen.PrimaryScreen.Bounds.Height - 500 + bar.calc.Height
+                        Me.Height = Screen.PrimaryScreen.Bounds.Height - 500 + bar.home.Height
                     End If
 
                     Dim dr2 As New System.IO.StreamReader(f(i))
@@ -255,7 +255,7 @@ Public Class catbar
 
     Private Sub iconic_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        ' Leaving an icon restores it to 31 by 30 pixels, whatever size bar.calc gave it.
+        ' Leaving an icon restores it to 31 by 30 pixels, whatever size bar.home gave it.
         sender.width = 31
         sender.height = 30
 

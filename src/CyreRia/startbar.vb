@@ -52,7 +52,7 @@ Public Class startbar
 
 
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub startbar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Starts far off-screen so the panel is not seen until a slide animation moves it.
         Me.Top = -900
@@ -313,7 +313,7 @@ Public Class startbar
 
     End Sub
 
-    Private Sub mail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ex.Click
+    Private Sub ex_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ex.Click
 
     End Sub
 
@@ -324,7 +324,7 @@ Public Class startbar
 
     End Sub
 
-    Private Sub mail_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ex.MouseMove
+    Private Sub ex_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ex.MouseMove
         bar.namaapp.Visible = True
         bar.namaapp.Text = "Exit CyreRia"
     End Sub

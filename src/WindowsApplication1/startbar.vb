@@ -42,7 +42,7 @@ Public Class startbar
         End If
 
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub startbar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Black is the form's BackColor, so every pure black pixel, including any in the theme
         ' images, is drawn see-through.
         Me.TransparencyKey = Me.BackColor
@@ -310,7 +310,7 @@ Public Class startbar
 
     End Sub
 
-    Private Sub mail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ex.Click
+    Private Sub ex_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ex.Click
 
     End Sub
 
@@ -323,7 +323,7 @@ Public Class startbar
         End If
     End Sub
 
-    Private Sub mail_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ex.MouseMove
+    Private Sub ex_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ex.MouseMove
         bar.namaapp.Visible = True
         bar.namaapp.Text = "Exit Alleza-Bar"
     End Sub

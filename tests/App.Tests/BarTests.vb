@@ -103,20 +103,20 @@ Public Class BarTests
         Run(Sub()
                 Fresh()
                 Dim b = StartBar()
-                Fire(b, "calc_MouseMove", b.calc, Click(MouseButtons.None))
+                Fire(b, "home_MouseMove", b.home, Click(MouseButtons.None))
                 Assert.Equal("Home Bar", b.namaapp.Text)
-                Fire(b.calc, "OnMouseEnter", EventArgs.Empty)
+                Fire(b.home, "OnMouseEnter", EventArgs.Empty)
                 Pump(2000, Function() Not My.MyProject.Forms.launcher.animator.Enabled)
-                Assert.Equal(New Drawing.Size(41, 40), b.calc.Size)
-                Fire(b.calc, "OnMouseLeave", EventArgs.Empty)
-                Assert.Equal(New Drawing.Size(31, 30), b.calc.Size)
+                Assert.Equal(New Drawing.Size(41, 40), b.home.Size)
+                Fire(b.home, "OnMouseLeave", EventArgs.Empty)
+                Assert.Equal(New Drawing.Size(31, 30), b.home.Size)
                 Fresh()
                 Write("Resource/icon.src", "0")
                 b = StartBar()
-                Dim before = b.calc.Size
-                Fire(b.calc, "OnMouseEnter", EventArgs.Empty)
+                Dim before = b.home.Size
+                Fire(b.home, "OnMouseEnter", EventArgs.Empty)
                 Pump(200)
-                Assert.Equal(before, b.calc.Size)
+                Assert.Equal(before, b.home.Size)
             End Sub)
     End Sub
 End Class

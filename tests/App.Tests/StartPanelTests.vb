@@ -10,11 +10,11 @@ Public Class StartPanelTests
                 Dim b = StartBar()
                 Dim s = My.MyProject.Forms.CyreRia_startbar
                 Assert.Equal({"http://localhost/"}, s.weba.Items.Cast(Of String)().ToArray())
-                Fire(b, "calc_MouseClick", b.calc, Click())
+                Fire(b, "home_MouseClick", b.home, Click())
                 Assert.True(b.isclicked)
                 Pump(3000, Function() Not s.anima.Enabled)
                 Assert.Equal(b.Height, s.Top)
-                Fire(b, "calc_MouseClick", b.calc, Click())
+                Fire(b, "home_MouseClick", b.home, Click())
                 Pump(3000, Function() Not s.animab.Enabled)
                 Assert.Equal(-s.Height, s.Top)
                 Assert.False(b.isclicked)
