@@ -149,7 +149,7 @@ Partial Public Class bar
         Catch
 
             Me.BackgroundImage = My.Resources.bar
-            MsgBox("The source file had been removed. Please fix the spesific path", CType((MsgBoxStyle.Information + MsgBoxStyle.OkOnly), MsgBoxStyle), "Error Loading")
+            MsgBox("The source file had been removed. Please fix the spesific path", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error Loading")
         End Try
 
     End Sub

@@ -170,7 +170,6 @@ Partial Public Class bar
         ' The white background is only shown while moving. Transparent is restored in the same
         ' branch that stops the timer.
         applic.BackColor = Color.White
-        Dim ua As Color
         If posisi = "atas" Or posisi = "bawah" Then
             applic.Top = applic.Top - speed
             ' The stop check clamps to the exact target, so a speed that overshoots still lands on
@@ -200,7 +199,6 @@ Partial Public Class bar
     Private Sub fila2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fila2.Tick
         downf.Enabled = False
         applic.BackColor = Color.White
-        Dim ua As Color
         If posisi = "atas" Or posisi = "bawah" Then
             applic.Top = applic.Top + speed
             If applic.Top >= fawal + Me.Height Then
@@ -248,7 +246,6 @@ Partial Public Class bar
     Private Sub fol1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fol1.Tick
         fup.Enabled = False
         tabs.BackColor = Color.White
-        Dim ua As Color
         If posisi = "atas" Or posisi = "bawah" Then
             tabs.Top = tabs.Top - speed
             If tabs.Top <= fawal - Me.Height Then
@@ -271,7 +268,6 @@ Partial Public Class bar
     Private Sub fol2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fol2.Tick
         fdown.Enabled = False
         tabs.BackColor = Color.White
-        Dim ua As Color
         If posisi = "atas" Or posisi = "bawah" Then
             tabs.Top = tabs.Top + speed
             If tabs.Top >= fawal + Me.Height Then
@@ -464,8 +460,8 @@ Partial Public Class bar
         End If
         Try
             ' Renaming the category folder moves all of its shortcut records with it.
-            If System.IO.Directory.Exists(App_Path() & "Tab" & "" & "\" & fold.Items(tags)) = True Then
-                Rename(App_Path() & "Tab" & "" & "\" & fold.Items(tags), App_Path() & "Tab" & "" & "\" & lapa)
+            If System.IO.Directory.Exists(App_Path() & "Tab\" & fold.Items(tags)) = True Then
+                Rename(App_Path() & "Tab\" & fold.Items(tags), App_Path() & "Tab\" & lapa)
             End If
             If System.IO.File.Exists(App_Path() & "Tab Picture\" & fold.Items(tags) & ".src") = True Then
                 Rename(App_Path() & "Tab Picture\" & fold.Items(tags) & ".src", App_Path() & "Tab Picture\" & lapa & ".src")
@@ -502,11 +498,11 @@ Partial Public Class bar
         ' record.
         If InStr(tg, ".") <> 0 Then tg = Microsoft.VisualBasic.Left(tg, InStrRev(tg, ".") - 1)
         tg = tg & ".src"
-        tg = App_Path() & "Tab" & "" & "\" & fold.Items(tags) & "\" & tg
+        tg = App_Path() & "Tab\" & fold.Items(tags) & "\" & tg
         Dim bw As New IO.StreamWriter(tg)
         bw.Write(tx)
         bw.Close()
-        catbar.adder(App_Path() & "Tab" & "" & "\" & fold.Items(tags))
+        catbar.adder(App_Path() & "Tab\" & fold.Items(tags))
     End Sub
 
     Private Sub AddFolderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddFolderToolStripMenuItem.Click
@@ -516,7 +512,7 @@ Partial Public Class bar
         Dim tx As String = fbd.SelectedPath
         Dim tg As String = namain(tx)
         ' Folder names keep their whole name and get no extension trim.
-        tg = App_Path() & "Tab" & "" & "\" & fold.Items(tags) & "\" & tg & ".src"
+        tg = App_Path() & "Tab\" & fold.Items(tags) & "\" & tg & ".src"
         Dim bw As New IO.StreamWriter(tg)
         bw.Write(tx)
         bw.Close()
@@ -526,10 +522,10 @@ Partial Public Class bar
     Private Sub RemoveToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveToolStripMenuItem1.Click
         ' The category page goes back to 1 before the category is removed.
         skr = 1
-        If System.IO.Directory.Exists(App_Path() & "Tab" & "" & "\" & fold.Items(tags)) = True Then
+        If System.IO.Directory.Exists(App_Path() & "Tab\" & fold.Items(tags)) = True Then
             ' True deletes recursively. Without it, a category folder still holding shortcut
             ' records would raise an IOException.
-            System.IO.Directory.Delete(App_Path() & "Tab" & "" & "\" & fold.Items(tags), True)
+            System.IO.Directory.Delete(App_Path() & "Tab\" & fold.Items(tags), True)
         End If
         If System.IO.File.Exists(App_Path() & "Tab Picture\" & fold.Items(tags) & ".src") = True Then
             System.IO.File.Delete(App_Path() & "Tab Picture\" & fold.Items(tags) & ".src")

@@ -53,7 +53,7 @@ Partial Public Class bar
 
         Dim handle2 As Long
         handle2 = FindWindowEx(0, 0, "Shell_TrayWnd", vbNullString)
-        Call PostMessage(handle2, WM_COMMAND, 3, 0)
+        Call PostMessage(handle2, WM_COMMAND, CLS, 0)
 
     End Sub
 

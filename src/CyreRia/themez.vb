@@ -367,7 +367,7 @@ Public Class themez
             ' This local shadows the class field warna and is untyped, so it holds an Integer
             ' first and a String afterwards.
             Dim warna
-            warna = Convert.ToInt32(cd.Color.ToArgb)
+            warna = cd.Color.ToArgb
             ' Hex gives the ARGB value as unsigned hex, alpha first. For example, Color.Red has
             ' ToArgb -65536, which becomes "FFFF0000" and is saved as "#FFFF0000".
             warna = Hex(warna)
